@@ -6,7 +6,7 @@ Partial Public Class dsExtractData
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddtblOvertimeRow( _
+        Public Overloads Function AddtblOvertimeRow( _
                     ByVal idxOvertime As Double,  _
                     ByVal NameOvertime As String,  _
                     ByVal IncludeVacation As Boolean,  _
