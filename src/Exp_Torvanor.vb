@@ -191,7 +191,7 @@ Public Class Exp_Torvanor
             tpSAPFileHDR = """Record Indicator"",PERNR,BEGDA,ENDA,AWART,STDAZ"
             objStreamWriter.WriteLine(tpSAPFileHDR)
 
-            tpSAPFileHDR = """Absence Type (Constant)"",""Personnel Number"",""Begin Date (YYYYMMDD)"",""End Date (YYYYMMDD)"",""Absence Type,""Hours"""
+            tpSAPFileHDR = """Absence Type (Constant)"",""Personnel Number"",""Begin Date (YYYYMMDD)"",""End Date (YYYYMMDD)"",""Absence Type"",""Hours"""
             objStreamWriter.WriteLine(tpSAPFileHDR)
 
             Dim tpstr2() As String = strAbsenceHours.Split(vbCrLf)
