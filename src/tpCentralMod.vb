@@ -1,9 +1,3 @@
-#Region "Imports"
-
-Imports System.Data.Common
-
-#End Region
-
 Module tpCentralMod
 
 
@@ -43,10 +37,14 @@ Module tpCentralMod
     End Function
 
     Public Function TPChangeDatabaseDataSource(ByVal ConnectionString As String, ByVal DataSource As String) As String
-        Dim tpBuilder As New DbConnectionStringBuilder
-        tpBuilder.ConnectionString = ConnectionString
-        tpBuilder("Data Source") = DataSource
-        Return tpBuilder.ConnectionString
+        Dim tpParts() As String = ConnectionString.Split(";"c)
+        Dim I As Integer
+        For I = 0 To tpParts.GetUpperBound(0)
+            If tpParts(I).Trim.StartsWith("Data Source=", StringComparison.OrdinalIgnoreCase) Then
+                tpParts(I) = "Data Source=" & DataSource
+            End If
+        Next
+        Return String.Join(";", tpParts)
     End Function
 
     ''' <summary>
