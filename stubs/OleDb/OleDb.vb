@@ -2,7 +2,6 @@
 ' Compiled into the program off Windows only: these classes take the place of the framework's
 ' OleDb types, with only the members that the program calls, and hand the SQL on to SQLite
 ' (Mono.Data.Sqlite). A tpData.mdb on this machine is a SQLite file.
-Imports System.Collections.Generic
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
 

@@ -35,7 +35,7 @@ Public Class ExportTests
 
         TpCentralFolder.WithForm(
             Sub(form)
-                TpCentralFolder.Answering(form, AddressOf form.BtnBrowse.PerformClick,
+                TpCentralFolder.Answering(AddressOf form.BtnBrowse.PerformClick,
                     Sub(dialog)
                         openedAt = form.FolderBrowser.SelectedPath
                         form.FolderBrowser.SelectedPath = chosen
@@ -78,7 +78,7 @@ Public Class ExportTests
                     WageCodes(form)(i).Text = codes(i)
                 Next
 
-                Dim boxes = TpCentralFolder.Answering(form, AddressOf form.BtnExport.PerformClick)
+                Dim boxes = TpCentralFolder.Answering(AddressOf form.BtnExport.PerformClick)
 
                 Assert.Equal({"Successful Export: The export was created successfully!"}, boxes)
                 Assert.Equal({
@@ -115,7 +115,7 @@ Public Class ExportTests
             Sub(form)
                 form.cboxCompany.SelectedIndex = 0
                 form.txtFileName.Text = " "
-                Dim boxes = TpCentralFolder.Answering(form, AddressOf form.BtnExport.PerformClick)
+                Dim boxes = TpCentralFolder.Answering(AddressOf form.BtnExport.PerformClick)
 
                 Assert.Equal({"Export Error: You must enter a name for the file to continue."}, boxes)
                 Assert.Empty(Directory.GetFiles(form.TxtFileLocation.Text))
@@ -130,7 +130,7 @@ Public Class ExportTests
         TpCentralFolder.WithForm(
             Sub(form)
                 form.cboxCompany.SelectedIndex = 0
-                Dim boxes = TpCentralFolder.Answering(form, AddressOf form.BtnExport.PerformClick)
+                Dim boxes = TpCentralFolder.Answering(AddressOf form.BtnExport.PerformClick)
 
                 Assert.Empty(boxes)
                 Assert.False(Directory.Exists(form.TxtFileLocation.Text))

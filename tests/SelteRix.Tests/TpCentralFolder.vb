@@ -54,12 +54,12 @@ Friend Class TpCentralFolder
     ''' Runs action while a timer answers the modal boxes that it opens (answer, else Close), and
     ''' gives the caption and text of each.
     ''' </summary>
-    Public Shared Function Answering(form As Form, action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
+    Public Shared Function Answering(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
         Dim boxes As New List(Of String)
         Using timer As New Timer With {.Interval = 200}
             AddHandler timer.Tick,
                 Sub()
-                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form AndAlso TypeOf f IsNot Exp_Torvanor).ToList()
+                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f IsNot Exp_Torvanor).ToList()
                         boxes.Add(box.Text & ": " & box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(box))
                         If answer Is Nothing Then box.Close() Else answer(box)
                     Next

@@ -32,7 +32,7 @@ Public Class UpdatesTests
         Dim data As New TpCentralFolder("Acme Tools")
         TpCentralFolder.WithForm(
             Sub(form)
-                Dim boxes = TpCentralFolder.Answering(form, AddressOf form.btnUpdates.PerformClick)
+                Dim boxes = TpCentralFolder.Answering(AddressOf form.btnUpdates.PerformClick)
 
                 Assert.Equal(2, boxes.Count)
                 Assert.Contains("Failed to launch", boxes(1))
